@@ -58,7 +58,7 @@ Partial Class Filter
         Me.OleDbInsertCommand3 = New System.Data.OleDb.OleDbCommand
         Me.OleDbSelectCommand3 = New System.Data.OleDb.OleDbCommand
         Me.OleDbUpdateCommand3 = New System.Data.OleDb.OleDbCommand
-        Me.DsTypes1 = New VideoBaseTwo.dsTypes
+        Me.DsTypes1 = New VideoBaseTwo.dsType
         Me.lblMedia = New System.Windows.Forms.Label
         Me.lblSubTitle = New System.Windows.Forms.Label
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
@@ -485,7 +485,7 @@ Partial Class Filter
     Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbConnection1 As System.Data.OleDb.OleDbConnection
     Friend WithEvents daRating As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents DsTypes1 As VideoBaseTwo.dsTypes
+    Friend WithEvents DsTypes1 As VideoBaseTwo.dsType
     Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand2 As System.Data.OleDb.OleDbCommand
 

@@ -38,7 +38,7 @@ Partial Class InfoForm
     Friend WithEvents txtScreenwriter As System.Windows.Forms.TextBox
     Friend WithEvents txtActorOne As System.Windows.Forms.TextBox
     Friend WithEvents txtActorTwo As System.Windows.Forms.TextBox
-    Friend WithEvents DsInfo1 As VideoBaseTwo.daInfo
+    Friend WithEvents DsInfo1 As VideoBaseTwo.dsInfo
     Friend WithEvents txtActorThree As System.Windows.Forms.TextBox
     Friend WithEvents lblLenght As System.Windows.Forms.Label
     Friend WithEvents lblActorOne As System.Windows.Forms.Label
@@ -54,7 +54,7 @@ Partial Class InfoForm
         Me.btnReturn = New System.Windows.Forms.Button()
         Me.lblDirector = New System.Windows.Forms.Label()
         Me.txtDirector = New System.Windows.Forms.TextBox()
-        Me.DsInfo1 = New VideoBaseTwo.daInfo()
+        Me.DsInfo1 = New VideoBaseTwo.dsInfo()
         Me.lblImdb = New System.Windows.Forms.Label()
         Me.txtImdb = New System.Windows.Forms.TextBox()
         Me.btnImbdLink = New System.Windows.Forms.Button()

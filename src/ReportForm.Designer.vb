@@ -33,9 +33,9 @@ Partial Class ReportForm
     Friend WithEvents dgSubTitle As System.Windows.Forms.DataGrid
     Friend WithEvents OleDbInsertCommand3 As System.Data.OleDb.OleDbCommand
     Friend WithEvents dgRating As System.Windows.Forms.DataGrid
-    Friend WithEvents DsReport1 As VideoBaseTwo.dsReport
+    Friend WithEvents DsReport1 As VideoBaseTwo.dsType
     Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents DsMedia1 As VideoBaseTwo.dsMedia
+    Friend WithEvents DsMedia1 As VideoBaseTwo.dsType
     Friend WithEvents btnPSetup As System.Windows.Forms.Button
     Friend WithEvents OleDbConnection1 As System.Data.OleDb.OleDbConnection
     Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
@@ -82,14 +82,14 @@ Partial Class ReportForm
         Me.OleDbUpdateCommand3 = New System.Data.OleDb.OleDbCommand
         Me.OleDbDeleteCommand3 = New System.Data.OleDb.OleDbCommand
         Me.daSubTitle = New System.Data.OleDb.OleDbDataAdapter
-        Me.DsReport1 = New dsReport
+        Me.DsReport1 = New dsType
         Me.btnReturn = New System.Windows.Forms.Button
         Me.OleDbSelectCommand4 = New System.Data.OleDb.OleDbCommand
         Me.OleDbInsertCommand4 = New System.Data.OleDb.OleDbCommand
         Me.OleDbUpdateCommand4 = New System.Data.OleDb.OleDbCommand
         Me.OleDbDeleteCommand4 = New System.Data.OleDb.OleDbCommand
         Me.daMedia = New System.Data.OleDb.OleDbDataAdapter
-        Me.DsMedia1 = New dsMedia
+        Me.DsMedia1 = New dsType
         Me.btnPSetup = New System.Windows.Forms.Button
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
         Me.PageSetupDialog1 = New System.Windows.Forms.PageSetupDialog

@@ -22,7 +22,7 @@ Partial Class TypeForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.dgType = New System.Windows.Forms.DataGrid()
-        Me.DsCustomType1 = New VideoBaseTwo.dsCustomType()
+        Me.DsCustomType1 = New VideoBaseTwo.dsType()
         Me.btnReady = New System.Windows.Forms.Button()
         Me.btnCancel = New System.Windows.Forms.Button()
         Me.daCustomGenreType = New System.Data.OleDb.OleDbDataAdapter()
@@ -249,7 +249,7 @@ Partial Class TypeForm
     Friend WithEvents OleDbConnection1 As System.Data.OleDb.OleDbConnection
     Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand2 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents DsCustomType1 As dsCustomType
+    Friend WithEvents DsCustomType1 As dsType
     Friend WithEvents OleDbUpdateCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
