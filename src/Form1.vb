@@ -56,6 +56,9 @@ Public Class Form1
 
         dvTitles.Table = DsVideo.Titles
         dvTitles.Sort = "IDTitle"
+        ' Both grids are read-only, so their views offer no new row. Mono's DataGrid would
+        ' otherwise try to edit that row when an empty grid gets the focus, and fail.
+        dvTitles.AllowNew = False
 
         appDir = Directory.GetCurrentDirectory()
 
@@ -75,6 +78,7 @@ Public Class Form1
         daMedia.Fill(DsVideo.Media)
 
         dvMedia.Table = DsVideo.Media
+        dvMedia.AllowNew = False
         dvFilMedia.Table = DsVideo.Media
 
         newIDMedia = 0

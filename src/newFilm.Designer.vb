@@ -604,6 +604,7 @@ Partial Class newFilm
         Me.cmbSubDVDR.Name = "cmbSubDVDR"
         Me.cmbSubDVDR.Size = New System.Drawing.Size(96, 21)
         Me.cmbSubDVDR.TabIndex = 27
+        Me.cmbSubDVDR.Tag = "clear"
         '
         'cmbItemDVDR
         '
@@ -611,6 +612,7 @@ Partial Class newFilm
         Me.cmbItemDVDR.Name = "cmbItemDVDR"
         Me.cmbItemDVDR.Size = New System.Drawing.Size(48, 21)
         Me.cmbItemDVDR.TabIndex = 28
+        Me.cmbItemDVDR.Tag = "clear"
         '
         'newFilm
         '

@@ -291,8 +291,7 @@ Public Class newFilm
     Private Sub clearForm()
         '   clear the form
         Dim RootControl As Control
-        ' Only top-level controls tagged "clear" are blanked. The DVD R combos carry no tag, so
-        ' their text stays.
+        ' Only top-level controls tagged "clear" are blanked.
         For Each RootControl In Controls
             If RootControl.Tag = "clear" Then RootControl.Text = ""
         Next
