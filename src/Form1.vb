@@ -1271,7 +1271,7 @@ Public Class Form1
         '****************************************************************************************
         'Opens the comment/request/bug report page.
         '****************************************************************************************
-        Process.Start("http://203.0.113.10/ComRegBug/Request.aspx")
+        Process.Start(Configuration.ConfigurationManager.AppSettings("CommentPage"))
     End Sub
 
     Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint

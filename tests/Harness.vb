@@ -16,8 +16,15 @@ Public Class Harness
     Private ReadOnly answered As New List(Of String)
     Private ReadOnly watchdog As New Timer With {.Interval = 30000}
 
+    ''' <summary>The stand-in opener, stubs/xdg-open, comes first on PATH, as in the README's start.</summary>
+    Shared Sub New()
+        Dim stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
+        Environment.SetEnvironmentVariable("PATH", stubs & ":" & Environment.GetEnvironmentVariable("PATH"))
+    End Sub
+
     Public Sub New(Optional ByVal seed As String = "")
         Directory.CreateDirectory(Folder)
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Path.Combine(Folder, "opened.log"))
         Sql(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "VideoDat.sql")) & seed)
         Directory.SetCurrentDirectory(Folder)
         Dim state As Type = GetType(Form1).Assembly.GetType("VideoBaseTwo.Module1")
@@ -45,6 +52,16 @@ Public Class Harness
             End Using
         End Using
     End Sub
+
+    ''' <summary>What the opener was asked to open, once it has this many lines (or after 10 seconds).</summary>
+    Public Function Opened(ByVal count As Integer) As String()
+        Dim log As String = Path.Combine(Folder, "opened.log")
+        For wait As Integer = 1 To 100
+            If File.Exists(log) AndAlso File.ReadAllLines(log).Length >= count Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return If(File.Exists(log), File.ReadAllLines(log), New String() {})
+    End Function
 
     ''' <summary>The rows of a query, each as its values joined by "|".</summary>
     Public Function Rows(ByVal query As String) As List(Of String)
