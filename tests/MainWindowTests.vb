@@ -10,4 +10,98 @@ Public Class MainWindowTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ARowHeaderClickShowsThatTitlesMedia()
+        Using program As New Harness(Harness.Films)
+            Dim grid As DataGrid = Harness.Find(Of DataGrid)(program.Main, "dgTitles")
+            Dim cell As Drawing.Rectangle = grid.GetCellBounds(2, 0)
+            Dim press As New MouseEventArgs(MouseButtons.Left, 1, cell.Left - 10, cell.Top + cell.Height \ 2, 0)
+            GetType(DataGrid).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {press})
+            Assert.Equal({"3|DVD R|3|German"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgMedia")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheTitleWithItsMediaAndInfoUntilUpdate()
+        Using program As New Harness(Harness.Films & "INSERT INTO Info (IDTitle, Director) VALUES (1, 'Someone');")
+            Harness.Click(program.Main, "btnDeleteRow")
+            Assert.Equal({"2|Sea Wolves|Action|**", "3|Night Train|Thriller|****"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgTitles")))
+            Assert.Equal("2", Harness.Find(Of Label)(program.Main, "lblCountPrint").Text)
+            Assert.Equal(3, program.Rows("SELECT * FROM Titles").Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UpdateWritesTheChangesAndThenHasNoneToWrite()
+        Using program As New Harness(Harness.Films & "INSERT INTO Info (IDTitle, Director) VALUES (1, 'Someone');")
+            Harness.Click(program.Main, "btnDeleteRow")
+            program.ExpectMessage("OK")
+            program.ExpectMessage("OK")
+            Harness.Click(program.Main, "btnUpdate")
+            Assert.Equal({"2", "3"}, program.Rows("SELECT IDTitle FROM Titles"))
+            Assert.Equal({"2", "3"}, program.Rows("SELECT IDTitle FROM Media"))
+            Assert.Empty(program.Rows("SELECT * FROM Info"))
+            program.ExpectMessage()
+            Harness.Click(program.Main, "btnUpdate")
+            Assert.Equal({"Accept changes  to VideoBase?", "Update done!", "No Records where changed, so there is no need to update now!"}, program.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UpdateOfAnEmptyGridWarnsThatEveryFilmGoes()
+        Using program As New Harness("INSERT INTO Titles VALUES (1, 'Alone', 'Drama', '*');")
+            Harness.Click(program.Main, "btnDeleteRow")
+            program.ExpectMessage("OK")
+            program.ExpectMessage("Cancel")
+            Harness.Click(program.Main, "btnUpdate")
+            Assert.Equal("Because the grid is empty, this will delete all films in database!!", program.Messages.Last())
+            Assert.Equal({"1|Alone"}, program.Rows("SELECT IDTitle, Title FROM Titles"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchStepsThroughTheSoundAlikeTitlesAndSaysWhenThereIsNone()
+        Using program As New Harness(Harness.Films)
+            Dim grid As DataGrid = Harness.Find(Of DataGrid)(program.Main, "dgTitles")
+            Dim shown As New List(Of Integer)
+            program.Expect(Of SearchForm)(Sub(form)
+                                              Harness.Find(Of TextBox)(form, "txtSearch").Text = "nigt"
+                                              program.Expect(Of NextSearch)(Sub(first)
+                                                                                shown.Add(grid.CurrentRowIndex)
+                                                                                program.Expect(Of NextSearch)(Sub(second)
+                                                                                                                  shown.Add(grid.CurrentRowIndex)
+                                                                                                                  Harness.Click(second, "btnSStop")
+                                                                                                              End Sub)
+                                                                                Harness.Click(first, "btnSNext")
+                                                                            End Sub)
+                                              Harness.Click(form, "btnSearchF")
+                                          End Sub)
+            Harness.Click(program.Main, "btnSearch")
+            Assert.Equal({0, 2}, shown)
+            Assert.Equal({"3|DVD R|3|German"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgMedia")))
+
+            program.Expect(Of SearchForm)(Sub(form)
+                                              Harness.Find(Of TextBox)(form, "txtSearch").Text = "wolf night"
+                                              program.ExpectMessage()
+                                              Harness.Click(form, "btnSearchF")
+                                          End Sub)
+            Harness.Click(program.Main, "btnSearch")
+            Assert.Equal({"No match found!"}, program.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitAsksFirstWhenChangesAreNotUpdated()
+        Using program As New Harness(Harness.Films)
+            Harness.Click(program.Main, "btnDeleteRow")
+            program.ExpectMessage("No")
+            Harness.Click(program.Main, "btnExit")
+            Assert.True(program.Main.Visible)
+            program.ExpectMessage("Yes")
+            program.Menu("File", "Exit")
+            Assert.False(program.Main.Visible)
+            Assert.Equal(2, program.Messages.Count)
+        End Using
+    End Sub
+
 End Class
