@@ -20,6 +20,8 @@ Public Class Harness
     Shared Sub New()
         Dim stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
         Environment.SetEnvironmentVariable("PATH", stubs & ":" & Environment.GetEnvironmentVariable("PATH"))
+        ' Mono's file dialogs open in the desktop folder and complain first when there is none.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
     End Sub
 
     Public Sub New(Optional ByVal seed As String = "")
