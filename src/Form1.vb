@@ -281,6 +281,9 @@ Public Class Form1
             ' pSettings is shared by setup, preview and print, so page choices carry over between
             ' them.
             PrintDocument1.DefaultPageSettings = pSettings
+            ' Mono's preview and print dialog leave their own print controller on the document, so
+            ' each print and preview starts again from the plain one.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             PrintDialog1.Document = PrintDocument1
             Dim result As DialogResult = PrintDialog1.ShowDialog
             If result = DialogResult.OK Then PrintDocument1.Print()
@@ -369,6 +372,9 @@ Public Class Form1
         '****************************************************************************************
         Try
             PrintDocument1.DefaultPageSettings = pSettings
+            ' Mono's preview and print dialog leave their own print controller on the document, so
+            ' each print and preview starts again from the plain one.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             Call Make_String()
             stringToPrint = strPrint
             PrintPreviewDialog1.Document = PrintDocument1

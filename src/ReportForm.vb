@@ -154,6 +154,9 @@ Public Class ReportForm
         Make_String() 'call receipt value
         Try
             PrintDocument1.DefaultPageSettings = pSettings
+            ' Mono's preview and print dialog leave their own print controller on the document, so
+            ' each print and preview starts again from the plain one.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             Make_String()
             ' PrintPage uses up stringToPrint, so it has to be filled before the preview asks for
             ' pages.
@@ -172,6 +175,9 @@ Public Class ReportForm
 
         Try
             PrintDocument1.DefaultPageSettings = pSettings
+            ' Mono's preview and print dialog leave their own print controller on the document, so
+            ' each print and preview starts again from the plain one.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             PrintDialog1.Document = PrintDocument1
             rc = PrintDialog1.ShowDialog()
             If rc = DialogResult.OK Then

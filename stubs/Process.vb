@@ -3,7 +3,7 @@
 ' so this hands the file or address to xdg-open, the desktop's opener, itself.
 Namespace Global.System.Diagnostics
 
-    Public Class Process
+    Friend Class Process
         Public Shared Sub Start(ByVal fileName As String)
             Shell("xdg-open """ & fileName & """")
         End Sub

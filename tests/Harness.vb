@@ -65,6 +65,53 @@ Public Class Harness
         Return If(File.Exists(log), File.ReadAllLines(log), New String() {})
     End Function
 
+    Public Shared ReadOnly PdfFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+
+    Public Shared Function Pdfs() As String()
+        Return If(Directory.Exists(PdfFolder), Directory.GetFiles(PdfFolder, "*.pdf"), New String() {})
+    End Function
+
+    ''' <summary>
+    ''' The text of the first PDF that the stand-in printer writes beside those there before
+    ''' (pdftotext -layout), or Nothing when none comes within 60 seconds.
+    ''' </summary>
+    Public Shared Function PrintedText(ByVal before() As String) As String
+        For wait As Integer = 1 To 600
+            Dim made() As String = Pdfs().Except(before).ToArray()
+            If made.Length > 0 Then
+                Threading.Thread.Sleep(500)
+                Dim start As New Diagnostics.ProcessStartInfo("pdftotext", "-layout """ & made(0) & """ -")
+                start.UseShellExecute = False
+                start.RedirectStandardOutput = True
+                Using reader As Diagnostics.Process = Diagnostics.Process.Start(start)
+                    Return reader.StandardOutput.ReadToEnd()
+                End Using
+            End If
+            Threading.Thread.Sleep(100)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Answers a print, page setup or other common dialog with its OK button.</summary>
+    Public Sub ExpectOK(Optional ByVal before As Action(Of Form) = Nothing)
+        Expect(Of Form)(Sub(dialog)
+                            If before IsNot Nothing Then before(dialog)
+                            ClickText(dialog, "OK")
+                        End Sub, "DialogForm")
+    End Sub
+
+    ''' <summary>
+    ''' Adds what a print preview showed, as "N pages, landscape True/False", then closes it.
+    ''' </summary>
+    Public Sub ExpectPreview(ByVal shown As List(Of String))
+        Expect(Of PrintPreviewDialog)(Sub(preview)
+                                          Application.DoEvents()
+                                          Dim pages As Array = CType(GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(preview.PrintPreviewControl), Array)
+                                          shown.Add(pages.Length & " pages, landscape " & preview.Document.DefaultPageSettings.Landscape)
+                                          preview.Close()
+                                      End Sub)
+    End Sub
+
     ''' <summary>The rows of a query, each as its values joined by "|".</summary>
     Public Function Rows(ByVal query As String) As List(Of String)
         Dim found As New List(Of String)

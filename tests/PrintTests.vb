@@ -1,0 +1,31 @@
+Public Class PrintTests
+
+    <Fact>
+    Public Sub TheTitleListIsSetUpPreviewedAndPrintedAsFixedWidthText()
+        Using program As New Harness(Harness.Films)
+            program.ExpectOK(Sub(setup)
+                                 For Each choice As RadioButton In AllControls(setup).OfType(Of RadioButton)()
+                                     If choice.Text.Replace("&", "") = "Landscape" Then choice.Checked = True
+                                 Next
+                             End Sub)
+            program.Menu("File", "Print Setup")
+            Dim pages As New List(Of String)
+            program.ExpectPreview(pages)
+            program.Menu("File", "Print Preview")
+            Assert.Equal({"1 pages, landscape True"}, pages)
+
+            Dim before() As String = Harness.Pdfs()
+            program.ExpectOK()
+            program.Menu("File", "Print")
+            Dim printed As String = Harness.PrintedText(before)
+            Assert.Empty(program.Messages)
+            Assert.Contains("3 :Night Train", printed)
+            Assert.Contains("Total count movies : 3", printed)
+        End Using
+    End Sub
+
+    Friend Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(child) {child}.Concat(AllControls(child)))
+    End Function
+
+End Class
