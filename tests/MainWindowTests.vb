@@ -91,6 +91,22 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub WordsThatSoundAlikeGetTheSameCode()
+        Dim first As New stringSound
+        Dim second As New stringSound
+        For Each pair As String() In {New String() {"Robert", "rupert"}, New String() {"Night", "nigt"}, New String() {"Smith", "Smyth"}}
+            first.search(pair(0))
+            second.search(pair(1))
+            Assert.Equal(first.S, second.S)
+        Next
+        For Each pair As String() In {New String() {"Night", "Knight"}, New String() {"Night", "Nite"}, New String() {"Wolves", "Wolf"}}
+            first.search(pair(0))
+            second.search(pair(1))
+            Assert.NotEqual(first.S, second.S)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ExitAsksFirstWhenChangesAreNotUpdated()
         Using program As New Harness(Harness.Films)
             Harness.Click(program.Main, "btnDeleteRow")
