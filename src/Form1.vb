@@ -59,6 +59,7 @@ Public Class Form1
         ' Both grids are read-only, so their views offer no new row. Mono's DataGrid would
         ' otherwise try to edit that row when an empty grid gets the focus, and fail.
         dvTitles.AllowNew = False
+        AddHandler dvTitles.ListChanged, AddressOf View_ListChanged
 
         appDir = Directory.GetCurrentDirectory()
 
@@ -79,6 +80,7 @@ Public Class Form1
 
         dvMedia.Table = DsVideo.Media
         dvMedia.AllowNew = False
+        AddHandler dvMedia.ListChanged, AddressOf View_ListChanged
         dvFilMedia.Table = DsVideo.Media
 
         newIDMedia = 0
@@ -171,6 +173,20 @@ Public Class Form1
             dgMedia.DataSource = dvMedia
             dgTitles.Select(0)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono's DataGrid misses the rows that come into its view while it shows none, and fails when
+    ''' it then gets the focus. This runs before the grid hears of the change and binds it afresh,
+    ''' so that it starts from the rows the view holds.
+    ''' </summary>
+    Private Sub View_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        For Each grid As DataGrid In New DataGrid() {dgTitles, dgMedia}
+            If grid.DataSource Is sender AndAlso grid.VisibleRowCount = 0 AndAlso CType(sender, DataView).Count > 0 Then
+                grid.DataSource = Nothing
+                grid.DataSource = sender
+            End If
+        Next
     End Sub
 
     Private Sub dgTitles_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgTitles.MouseDown

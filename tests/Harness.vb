@@ -210,6 +210,7 @@ Public Class Harness
     Public Shared Function GridRows(ByVal grid As DataGrid) As List(Of String)
         Dim shown As New List(Of String)
         Dim manager As CurrencyManager = CType(grid.BindingContext(grid.DataSource, grid.DataMember), CurrencyManager)
+        If manager.Count > 0 Then Assert.True(grid.VisibleRowCount > 0, grid.Name & " shows none of its rows")
         For Each row As Object In manager.List
             Dim view As DataRowView = CType(row, DataRowView)
             shown.Add(String.Join("|", view.Row.Table.Columns.Cast(Of DataColumn)() _
