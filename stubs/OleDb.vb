@@ -20,10 +20,7 @@ Namespace Global.System.Data.OleDb
         ''' Only the Data Source is kept. It stays relative, so it is found from the current
         ''' directory when the connection opens, and a missing file fails as it does with Jet.
         ''' </summary>
-        Public Property ConnectionString() As String
-            Get
-                Return Sqlite.ConnectionString
-            End Get
+        Public WriteOnly Property ConnectionString() As String
             Set(ByVal value As String)
                 Dim given As New DbConnectionStringBuilder
                 given.ConnectionString = value
