@@ -234,5 +234,6 @@ Public Class Harness
         Application.DoEvents()
         Directory.SetCurrentDirectory(Path.GetTempPath())
         Directory.Delete(Folder, True)
+        Assert.DoesNotContain(answered, Function(message) message.StartsWith("unanswered dialog"))
     End Sub
 End Class
