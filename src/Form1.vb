@@ -436,8 +436,17 @@ Public Class Form1
             If dgTitles.VisibleRowCount > 0 Then
                 ' Deleting moves the grid and the binding position one row ahead, so both are set
                 ' back one. This is done only while rows remain.
-                CType(Me.dgTitles, DataGrid).CurrentRowIndex -= 1
-                CType(Me.BindingContext(dvTitles), BindingManagerBase).Position -= 1
+                If dgTitles.CurrentRowIndex < dvTitles.Count Then
+                    CType(Me.dgTitles, DataGrid).CurrentRowIndex -= 1
+                    CType(Me.BindingContext(dvTitles), BindingManagerBase).Position -= 1
+                Else
+                    ' Mono's grid keeps a deleted last row as its current row, and fails when it
+                    ' leaves it, while the binding has already moved to the row above. Bound
+                    ' afresh, the grid follows the binding.
+                    dgTitles.DataSource = Nothing
+                    dgTitles.DataSource = dvTitles
+                    dgTitles.CurrentRowIndex = Me.BindingContext(dvTitles).Position
+                End If
                 dgTitles.Select(dgTitles.CurrentRowIndex)
             End If
 

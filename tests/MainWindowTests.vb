@@ -23,11 +23,22 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub DeleteRemovesTheTitleWithItsMediaAndInfoUntilUpdate()
-        Using program As New Harness(Harness.Films & "INSERT INTO Info (IDTitle, Director) VALUES (1, 'Someone');")
+        Using program As New Harness(Harness.Films & "INSERT INTO Info (IDTitle, Director) VALUES (1, 'Someone');" & _
+                                     "INSERT INTO Titles VALUES (4, 'Toy Story', 'Comedy', '*');")
+            Dim grid As DataGrid = Harness.Find(Of DataGrid)(program.Main, "dgTitles")
             Harness.Click(program.Main, "btnDeleteRow")
-            Assert.Equal({"2|Sea Wolves|Action|**", "3|Night Train|Thriller|****"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgTitles")))
+            Assert.Equal({"2|Sea Wolves|Action|**", "3|Night Train|Thriller|****", "4|Toy Story|Comedy|*"}, Harness.GridRows(grid))
+            Assert.Equal("3", Harness.Find(Of Label)(program.Main, "lblCountPrint").Text)
+            Assert.Equal(4, program.Rows("SELECT * FROM Titles").Count)
+            ' The last row of the list: the row above it becomes current.
+            Dim cell As Drawing.Rectangle = grid.GetCellBounds(2, 0)
+            Dim press As New MouseEventArgs(MouseButtons.Left, 1, cell.Left - 10, cell.Top + cell.Height \ 2, 0)
+            GetType(DataGrid).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {press})
+            Harness.Click(program.Main, "btnDeleteRow")
+            Assert.Equal({"2|Sea Wolves|Action|**", "3|Night Train|Thriller|****"}, Harness.GridRows(grid))
+            Assert.Equal(1, grid.CurrentRowIndex)
+            Assert.Equal({"3|DVD R|3|German"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgMedia")))
             Assert.Equal("2", Harness.Find(Of Label)(program.Main, "lblCountPrint").Text)
-            Assert.Equal(3, program.Rows("SELECT * FROM Titles").Count)
         End Using
     End Sub
 
