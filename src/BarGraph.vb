@@ -270,6 +270,8 @@ Public Class BarGraph
                             ByVal ppea As PrintPageEventArgs)
 
         Dim rectPrint As RectangleF = ppea.Graphics.VisibleClipBounds
+        ' Mono reports an empty clip for a printer page, so the page's own bounds are used then.
+        If rectPrint.IsEmpty Then rectPrint = ppea.PageBounds
 
         Dim srcWidth As Single = bmpCanvas.Width
         Dim srcHeight As Single = bmpCanvas.Height

@@ -72,24 +72,35 @@ Public Class Harness
     End Function
 
     ''' <summary>
-    ''' The text of the first PDF that the stand-in printer writes beside those there before
-    ''' (pdftotext -layout), or Nothing when none comes within 60 seconds.
+    ''' The first PDF that the stand-in printer writes beside those there before, or Nothing when
+    ''' none comes within 60 seconds.
     ''' </summary>
-    Public Shared Function PrintedText(ByVal before() As String) As String
+    Public Shared Function PrintedFile(ByVal before() As String) As String
         For wait As Integer = 1 To 600
             Dim made() As String = Pdfs().Except(before).ToArray()
             If made.Length > 0 Then
                 Threading.Thread.Sleep(500)
-                Dim start As New Diagnostics.ProcessStartInfo("pdftotext", "-layout """ & made(0) & """ -")
-                start.UseShellExecute = False
-                start.RedirectStandardOutput = True
-                Using reader As Diagnostics.Process = Diagnostics.Process.Start(start)
-                    Return reader.StandardOutput.ReadToEnd()
-                End Using
+                Return made(0)
             End If
             Threading.Thread.Sleep(100)
         Next
         Return Nothing
+    End Function
+
+    ''' <summary>The text of the first PDF printed after before (pdftotext -layout), or Nothing.</summary>
+    Public Shared Function PrintedText(ByVal before() As String) As String
+        Dim made As String = PrintedFile(before)
+        Return If(made Is Nothing, Nothing, Run("pdftotext", "-layout """ & made & """ -"))
+    End Function
+
+    ''' <summary>Runs a program and returns what it writes.</summary>
+    Public Shared Function Run(ByVal program As String, ByVal arguments As String) As String
+        Dim start As New Diagnostics.ProcessStartInfo(program, arguments)
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        Using running As Diagnostics.Process = Diagnostics.Process.Start(start)
+            Return running.StandardOutput.ReadToEnd()
+        End Using
     End Function
 
     ''' <summary>Answers a print, page setup or other common dialog with its OK button.</summary>

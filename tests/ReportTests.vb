@@ -55,6 +55,7 @@ Public Class ReportTests
         Using program As New Harness(Harness.Films)
             Dim red As New List(Of Boolean)
             Dim printed As String = Nothing
+            Dim redPrinted As Integer
             program.Expect(Of ReportForm)(Sub(report)
                                               program.Expect(Of BarGraph)(Sub(graph)
                                                                               Dim picture As PictureBox = Harness.Find(Of PictureBox)(graph, "picGraph1")
@@ -67,7 +68,7 @@ Public Class ReportTests
                                                                               red.Add(CType(picture.Image, Drawing.Bitmap).GetPixel(135, 200) = Drawing.Color.FromArgb(255, 0, 0))
                                                                               Dim before() As String = Harness.Pdfs()
                                                                               Harness.Click(graph, "btnPrint")
-                                                                              printed = Harness.PrintedText(before)
+                                                                              printed = Harness.PrintedFile(before)
                                                                               Harness.Click(graph, "btnReturn")
                                                                           End Sub)
                                               Harness.Click(report, "btnGraph")
@@ -77,6 +78,18 @@ Public Class ReportTests
             Assert.Equal({False, True, False, True}, red)
             Assert.NotNull(printed)
             Assert.Empty(program.Messages)
+            ' The printed page shows the bars: it has red on it.
+            Dim page As String = Path.Combine(program.Folder, "graph")
+            Harness.Run("pdftoppm", "-png -r 20 -singlefile """ & printed & """ """ & page & """")
+            Using picture As New Drawing.Bitmap(page & ".png")
+                For x As Integer = 0 To picture.Width - 1
+                    For y As Integer = 0 To picture.Height - 1
+                        Dim pixel As Drawing.Color = picture.GetPixel(x, y)
+                        If pixel.R > 200 AndAlso pixel.G < 100 AndAlso pixel.B < 100 Then redPrinted += 1
+                    Next
+                Next
+            End Using
+            Assert.True(redPrinted > 0, "the printed graph has no bars")
         End Using
     End Sub
 
