@@ -696,7 +696,7 @@ Public Class Form1
         myEdit.ShowDialog()
 
 
-        ' The old media rows are removed only when the dialog returns OK.
+        ' The film changes only when the dialog returns OK; Cancel leaves it as it was.
         If myEdit.DialogResult = DialogResult.OK Then
             Modified = True
             'Delete all media info from selected titleID in datagrid
@@ -704,6 +704,9 @@ Public Class Form1
             For n = MediaCount To 0 Step -1
                 dvMedia(n).Delete()
             Next
+        Else
+            Edit = False
+            Exit Sub
         End If
 
         ' The row index is clamped into 0..Count-1 before it is used. It comes from the grid, not
@@ -715,7 +718,7 @@ Public Class Form1
         IDTitle = dvTitles(curTitle)(0)
 
         ' The title fields and the media rows below are written from nTitle, nGenre, nRating and
-        ' newMedia whatever the dialog returned.
+        ' newMedia.
         dvTitles(curTitle)(1) = nTitle
         dvTitles(curTitle)(2) = nGenre
         dvTitles(curTitle)(3) = nRating

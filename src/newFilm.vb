@@ -202,6 +202,12 @@ Public Class newFilm
         nRating = cmbRating.Text
         nGenre = cmbGenre.Text
 
+        ' Only the formats ticked now are stored, so every row is blanked first.
+        Dim mi As Integer
+        For mi = 0 To 6
+            emptyMedia(mi)
+        Next
+
         If chkCam.Checked Then
             If cmbSubCam.Text = "" Or cmbItemCam.Text = "" Then
                 MessageBox.Show("Fill SubTitle and Item for Cam!")
@@ -209,7 +215,6 @@ Public Class newFilm
                 Exit Sub
             End If
             ' Each format has a fixed row: Cam 0, DivX 1, DVD 2, SVCD 3, VCD 4, VHS 5, DVD R 6.
-            ' Rows of unchecked formats are left as they are.
             newMedia(0, 0) = "Cam"
             newMedia(0, 1) = cmbSubCam.Text
             newMedia(0, 2) = cmbItemCam.Text

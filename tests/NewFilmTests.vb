@@ -10,9 +10,15 @@ Public Class NewFilmTests
     End Sub
 
     <Fact>
-    Public Sub ReadyAddsTheFilmWithItsMedia()
+    Public Sub ReadyAddsTheFilmWithTheFormatsTickedAtThatMoment()
         Using program As New Harness(Harness.Films)
             program.Expect(Of newFilm)(Sub(form)
+                                           ' A refused Ready, after VCD passed its check, then another format.
+                                           Fill(form, "Quiet Harbour", "VCD", "Eng", "1")
+                                           Harness.Find(Of CheckBox)(form, "chkVHS").Checked = True
+                                           program.ExpectMessage()
+                                           Harness.Click(form, "btnReady")
+                                           Harness.Click(form, "btnClear")
                                            Fill(form, "Quiet Harbour", "DVDR", "Swed", "2")
                                            Harness.Click(form, "btnReady")
                                        End Sub)
@@ -23,6 +29,7 @@ Public Class NewFilmTests
             program.ExpectMessage("OK")
             Harness.Click(program.Main, "btnUpdate")
             Assert.Equal({"4|DVD R|2|Swed"}, program.Rows("SELECT IDTitle, Media, Items, SubTitle FROM Media WHERE IDTitle = 4"))
+            Assert.Equal("Fill SubTitle and Item for VHS!", program.Messages(0))
         End Using
     End Sub
 
@@ -101,6 +108,23 @@ Public Class NewFilmTests
             Assert.Equal("The Long Night|Drama|True|Dutch|2", shown)
             Assert.Equal("1|The Longest Night|Drama|***", Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgTitles"))(0))
             Assert.Equal({"1|DVD|1|Eng"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgMedia")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditCancelledAfterARefusedReadyLeavesTheFilmAsItWas()
+        Using program As New Harness(Harness.Films)
+            program.Expect(Of newFilm)(Sub(form)
+                                           Harness.Find(Of TextBox)(form, "txtTitle").Text = "The Longest Night"
+                                           Harness.Find(Of ComboBox)(form, "cmbSubVHS").Text = ""
+                                           program.ExpectMessage()
+                                           Harness.Click(form, "btnReady")
+                                           Harness.Click(form, "btnCancel")
+                                       End Sub)
+            Harness.Click(program.Main, "btnEdit")
+            Assert.Equal({"Fill SubTitle and Item for VHS!"}, program.Messages)
+            Assert.Equal("1|The Long Night|Drama|***", Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgTitles"))(0))
+            Assert.Equal({"1|DVD|1|Eng", "1|VHS|2|Dutch"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgMedia")))
         End Using
     End Sub
 
