@@ -638,7 +638,7 @@ Public Class Form1
         End If
 
         'update amount of movies seen in form
-        lblCountPrint.Text = CStr(DsVideo.Titles.Rows.Count)
+        lblCountPrint.Text = dvTitles.Count.ToString
     End Sub
 
 
@@ -949,7 +949,7 @@ Public Class Form1
                     dgTitles.UnSelect(matches(mCount))
                 End If
             Next
-            dgTitles.Select(matches(mCount))
+            dgTitles.Select(matches(mc - 1))
         End If
 
         If mySearch.DialogResult = DialogResult.No Then

@@ -49,17 +49,19 @@ Public Class ExportImportTests
 
     <Fact>
     Public Sub ImportDatAddsEachRecordUnderItsTitle()
-        Using program As New Harness()
+        Using program As New Harness("INSERT INTO Titles VALUES (1, 'Gone Soon', 'Drama', '*');")
+            ' A film deleted before the import is not counted.
+            Harness.Click(program.Main, "btnDeleteRow")
             Dim source As String = Path.Combine(program.Folder, "films.dat")
             File.WriteAllText(source, "3" & vbCrLf & """Alpha"",2,0,4,2,""2""" & vbCrLf & """Alpha"",5,1,4,2,""0""" & vbCrLf & """Beta"",1,0,3,1,""1""" & vbCrLf)
             program.ExpectFile(source)
             program.Menu("Options", "Import .dat (VDS)")
-            Assert.Equal({"1|Alpha|Drama|***", "2|Beta|Action|**"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgTitles")))
+            Assert.Equal({"2|Alpha|Drama|***", "3|Beta|Action|**"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgTitles")))
             Assert.Equal("2", Harness.Find(Of Label)(program.Main, "lblCountPrint").Text)
             program.ExpectMessage("OK")
             program.ExpectMessage("OK")
             Harness.Click(program.Main, "btnUpdate")
-            Assert.Equal({"1|DVD|1|Eng", "1|VHS|2|None", "2|DivX|1|Dutch"}, program.Rows("SELECT IDTitle, Media, Items, SubTitle FROM Media ORDER BY IDMedia"))
+            Assert.Equal({"2|DVD|1|Eng", "2|VHS|2|None", "3|DivX|1|Dutch"}, program.Rows("SELECT IDTitle, Media, Items, SubTitle FROM Media ORDER BY IDMedia"))
         End Using
     End Sub
 

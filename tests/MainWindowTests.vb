@@ -75,21 +75,27 @@ Public Class MainWindowTests
         Using program As New Harness(Harness.Films)
             Dim grid As DataGrid = Harness.Find(Of DataGrid)(program.Main, "dgTitles")
             Dim shown As New List(Of Integer)
-            program.Expect(Of SearchForm)(Sub(form)
-                                              Harness.Find(Of TextBox)(form, "txtSearch").Text = "nigt"
-                                              program.Expect(Of NextSearch)(Sub(first)
-                                                                                shown.Add(grid.CurrentRowIndex)
-                                                                                program.Expect(Of NextSearch)(Sub(second)
-                                                                                                                  shown.Add(grid.CurrentRowIndex)
-                                                                                                                  Harness.Click(second, "btnSStop")
-                                                                                                              End Sub)
-                                                                                Harness.Click(first, "btnSNext")
-                                                                            End Sub)
-                                              Harness.Click(form, "btnSearchF")
-                                          End Sub)
-            Harness.Click(program.Main, "btnSearch")
-            Assert.Equal({0, 2}, shown)
-            Assert.Equal({"3|DVD R|3|German"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgMedia")))
+            For Each lastAnswer As String In {"btnSNext", "btnSStop"}
+                Dim answer As String = lastAnswer
+                program.Expect(Of SearchForm)(Sub(form)
+                                                  Harness.Find(Of TextBox)(form, "txtSearch").Text = "nigt"
+                                                  program.Expect(Of NextSearch)(Sub(first)
+                                                                                    shown.Add(grid.CurrentRowIndex)
+                                                                                    program.Expect(Of NextSearch)(Sub(second)
+                                                                                                                      shown.Add(grid.CurrentRowIndex)
+                                                                                                                      Harness.Click(second, answer)
+                                                                                                                  End Sub)
+                                                                                    Harness.Click(first, "btnSNext")
+                                                                                End Sub)
+                                                  Harness.Click(form, "btnSearchF")
+                                              End Sub)
+                Harness.Click(program.Main, "btnSearch")
+                ' After the last match, by Next or Stop, that match stays current and highlighted.
+                Assert.Equal({0, 2}, shown.Skip(shown.Count - 2))
+                Assert.Equal(2, grid.CurrentRowIndex)
+                Assert.Equal({False, False, True}, {grid.IsSelected(0), grid.IsSelected(1), grid.IsSelected(2)})
+                Assert.Equal({"3|DVD R|3|German"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgMedia")))
+            Next
 
             program.Expect(Of SearchForm)(Sub(form)
                                               Harness.Find(Of TextBox)(form, "txtSearch").Text = "wolf night"
