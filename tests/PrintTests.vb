@@ -21,6 +21,11 @@ Public Class PrintTests
             Assert.Empty(program.Messages)
             Assert.Contains("3 :Night Train", printed)
             Assert.Contains("Total count movies : 3", printed)
+            ' The columns line up: the ":" before Media stands at one place on each film's line.
+            Dim mediaColumn = From line In printed.Split(ChrW(10)) Where Text.RegularExpressions.Regex.IsMatch(line, "^ *\d+ :") _
+                              Select line.IndexOf(":"c, line.IndexOf(":"c, line.IndexOf(":"c, line.IndexOf(":"c) + 1) + 1) + 1)
+            Assert.Equal(3, mediaColumn.Count())
+            Assert.Single(mediaColumn.Distinct())
         End Using
     End Sub
 
