@@ -148,6 +148,13 @@ Public Class Harness
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Presses the mouse on a grid row's header, as a user selects a row.</summary>
+    Public Shared Sub ClickRowHeader(ByVal grid As DataGrid, ByVal row As Integer)
+        Dim cell As Drawing.Rectangle = grid.GetCellBounds(row, 0)
+        Dim press As New MouseEventArgs(MouseButtons.Left, 1, cell.Left - 10, cell.Top + cell.Height \ 2, 0)
+        GetType(DataGrid).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {press})
+    End Sub
+
     ''' <summary>Clicks a menu item of the main window, by the texts on the way to it.</summary>
     Public Sub Menu(ByVal ParamArray path() As String)
         Dim items As Menu.MenuItemCollection = Main.Menu.MenuItems

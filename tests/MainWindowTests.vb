@@ -14,9 +14,7 @@ Public Class MainWindowTests
     Public Sub ARowHeaderClickShowsThatTitlesMedia()
         Using program As New Harness(Harness.Films)
             Dim grid As DataGrid = Harness.Find(Of DataGrid)(program.Main, "dgTitles")
-            Dim cell As Drawing.Rectangle = grid.GetCellBounds(2, 0)
-            Dim press As New MouseEventArgs(MouseButtons.Left, 1, cell.Left - 10, cell.Top + cell.Height \ 2, 0)
-            GetType(DataGrid).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {press})
+            Harness.ClickRowHeader(grid, 2)
             Assert.Equal({"3|DVD R|3|German"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgMedia")))
         End Using
     End Sub
@@ -31,9 +29,7 @@ Public Class MainWindowTests
             Assert.Equal("3", Harness.Find(Of Label)(program.Main, "lblCountPrint").Text)
             Assert.Equal(4, program.Rows("SELECT * FROM Titles").Count)
             ' The last row of the list: the row above it becomes current.
-            Dim cell As Drawing.Rectangle = grid.GetCellBounds(2, 0)
-            Dim press As New MouseEventArgs(MouseButtons.Left, 1, cell.Left - 10, cell.Top + cell.Height \ 2, 0)
-            GetType(DataGrid).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {press})
+            Harness.ClickRowHeader(grid, 2)
             Harness.Click(program.Main, "btnDeleteRow")
             Assert.Equal({"2|Sea Wolves|Action|**", "3|Night Train|Thriller|****"}, Harness.GridRows(grid))
             Assert.Equal(1, grid.CurrentRowIndex)
