@@ -28,6 +28,9 @@ Public Class NextSearch
         Me.lblstrSearch.Text = Module1.strSearch
         ' StartPosition is Manual, so this saved position is used instead of the designer's 20,20.
         Me.Location = New Point(Module1.setX, Module1.SetY)
+        ' Mono takes the caption off the designed client height of a form without a ControlBox, which
+        ' hides Next and Stop, so the designer's height is set again.
+        Me.ClientSize = New Size(Me.ClientSize.Width, 60)
     End Sub
 
     Private Sub btnSNext_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSNext.MouseHover

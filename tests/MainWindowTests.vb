@@ -71,12 +71,17 @@ Public Class MainWindowTests
         Using program As New Harness(Harness.Films)
             Dim grid As DataGrid = Harness.Find(Of DataGrid)(program.Main, "dgTitles")
             Dim shown As New List(Of Integer)
+            Dim reachable As New List(Of Boolean)
             For Each lastAnswer As String In {"btnSNext", "btnSStop"}
                 Dim answer As String = lastAnswer
                 program.Expect(Of SearchForm)(Sub(form)
                                                   Harness.Find(Of TextBox)(form, "txtSearch").Text = "nigt"
                                                   program.Expect(Of NextSearch)(Sub(first)
                                                                                     shown.Add(grid.CurrentRowIndex)
+                                                                                    For Each button As String In {"btnSNext", "btnSStop"}
+                                                                                        Dim bounds As Drawing.Rectangle = Harness.Find(Of Button)(first, button).Bounds
+                                                                                        reachable.Add(first.ClientRectangle.Contains(bounds.X + bounds.Width \ 2, bounds.Y + bounds.Height \ 2))
+                                                                                    Next
                                                                                     program.Expect(Of NextSearch)(Sub(second)
                                                                                                                       shown.Add(grid.CurrentRowIndex)
                                                                                                                       Harness.Click(second, answer)
@@ -88,6 +93,8 @@ Public Class MainWindowTests
                 Harness.Click(program.Main, "btnSearch")
                 ' After the last match, by Next or Stop, that match stays current and highlighted.
                 Assert.Equal({0, 2}, shown.Skip(shown.Count - 2))
+                ' The mouse reaches the middle of Next and of Stop.
+                Assert.Equal({True, True}, reachable.Skip(reachable.Count - 2))
                 Assert.Equal(2, grid.CurrentRowIndex)
                 Assert.Equal({False, False, True}, {grid.IsSelected(0), grid.IsSelected(1), grid.IsSelected(2)})
                 Assert.Equal({"3|DVD R|3|German"}, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgMedia")))
