@@ -357,7 +357,15 @@ Public Class Form1
         e.Graphics.MeasureString(stringToPrint, PrintFont, sizeMeasure, sf, _
                lineChars, lineLines)
         Dim printThis As String = stringToPrint.Substring(0, lineChars)
-        e.Graphics.DrawString(printThis, PrintFont, Brushes.Black, printOn, sf)
+        ' Mono draws text on a printer's page, whose VisibleClipBounds are empty, as if its hundredths
+        ' of an inch were points, so there the text is scaled back and drawn from the corner, since
+        ' the rectangle it is cut at would shrink with it.
+        If e.Graphics.VisibleClipBounds.IsEmpty Then
+            e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+            e.Graphics.DrawString(printThis, PrintFont, Brushes.Black, printOn.Location, sf)
+        Else
+            e.Graphics.DrawString(printThis, PrintFont, Brushes.Black, printOn, sf)
+        End If
         If lineChars < stringToPrint.Length Then
             stringToPrint = stringToPrint.Substring(lineChars)
             e.HasMorePages = True

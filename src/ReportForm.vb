@@ -209,7 +209,15 @@ Public Class ReportForm
 
         ' cha is the number of characters MeasureString found will fit on this page.
         Dim toPrint As String = stringToPrint.Substring(0, cha)
-        e.Graphics.DrawString(toPrint, PrintFont, System.Drawing.Brushes.Black, r, sf)
+        ' Mono draws text on a printer's page, whose VisibleClipBounds are empty, as if its hundredths
+        ' of an inch were points, so there the text is scaled back and drawn from the corner, since
+        ' the rectangle it is cut at would shrink with it.
+        If e.Graphics.VisibleClipBounds.IsEmpty Then
+            e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+            e.Graphics.DrawString(toPrint, PrintFont, System.Drawing.Brushes.Black, r.Location, sf)
+        Else
+            e.Graphics.DrawString(toPrint, PrintFont, System.Drawing.Brushes.Black, r, sf)
+        End If
 
         If cha < stringToPrint.Length Then
             stringToPrint = stringToPrint.Substring(cha)

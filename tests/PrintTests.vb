@@ -3,6 +3,12 @@ Public Class PrintTests
     <Fact>
     Public Sub TheTitleListIsSetUpPreviewedAndPrintedAsFixedWidthText()
         Using program As New Harness(Harness.Films)
+            ' On the default portrait page each film's line is printed whole, up to its Item's count.
+            Dim portrait() As String = Harness.Pdfs()
+            program.ExpectOK()
+            program.Menu("File", "Print")
+            Assert.Contains("DVD R:German:3", Harness.PrintedText(portrait))
+
             program.ExpectOK(Sub(setup)
                                  For Each choice As RadioButton In AllControls(setup).OfType(Of RadioButton)()
                                      If choice.Text.Replace("&", "") = "Landscape" Then choice.Checked = True

@@ -45,6 +45,8 @@ Public Class ReportTests
             Assert.Contains("--++ Report ++--", printed(0))
             Assert.Contains(DateString, printed(0))
             Assert.Contains("Total : 3", printed(0))
+            ' The portrait page holds the last column, the Media counts.
+            Assert.Matches("DVD R +:1", printed(0))
             Assert.DoesNotContain(DateString, printed(1))
             Assert.Contains("Total : 3", printed(1))
         End Using
