@@ -96,7 +96,7 @@ Partial Class Filter
     End Sub
     ''' <summary>
     ''' Copies the checked items of each group into the shared filter counts and arrays, then closes
-    ''' with OK. An empty group shows a message and leaves the dialog open.
+    ''' with OK. An empty group shows a message and leaves the dialog open and the filter unchanged.
     ''' </summary>
     Private Sub btnAccept_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAccept.Click
         Dim i As Integer
@@ -105,6 +105,24 @@ Partial Class Filter
         Dim Z As Integer
         Dim K As Integer
         If chkFilter.Checked = False Then
+            ' Every group is checked before any saved filter state changes, so a refused Accept
+            ' followed by Cancel leaves the filter as it was.
+            If clbGenre.CheckedItems.Count = 0 Then
+                MessageBox.Show("No genre's selected, please select at least one!")
+                Exit Sub
+            End If
+            If clbRating.CheckedItems.Count = 0 Then
+                MessageBox.Show("No Ratings selected, please select at least one!")
+                Exit Sub
+            End If
+            If clbSubs.CheckedItems.Count = 0 Then
+                MessageBox.Show("No SubTitles selected, please select at least one!")
+                Exit Sub
+            End If
+            If clbMedia.CheckedItems.Count = 0 Then
+                MessageBox.Show("No Media selected, please select at least one!")
+                Exit Sub
+            End If
             ' With every item in every group checked nothing would be hidden, so the filter counts
             ' as off. For example, all 7 media plus every genre, rating and subtitle row checked
             ' gives Filterset False.
@@ -114,10 +132,6 @@ Partial Class Filter
                 Filterset = True
             End If
             cntGenre = clbGenre.CheckedItems.Count
-            If cntGenre = 0 Then
-                MessageBox.Show("No genre's selected, please select at least one!")
-                Exit Sub
-            End If
             ' ReDim takes an upper bound, so the array gets cntGenre + 1 slots and the last one
             ' stays empty. Readers must loop to the count minus one, not to the array length; the
             ' same holds for the other three arrays.
@@ -126,28 +140,16 @@ Partial Class Filter
                 filGenre(i) = clbGenre.CheckedItems.Item(i).ToString
             Next
             cntRating = clbRating.CheckedItems.Count
-            If cntRating = 0 Then
-                MessageBox.Show("No Ratings selected, please select at least one!")
-                Exit Sub
-            End If
             ReDim filRating(cntRating)
             For i = 0 To cntRating - 1
                 filRating(i) = clbRating.CheckedItems.Item(i).ToString
             Next
             cntSubTitle = clbSubs.CheckedItems.Count
-            If cntSubTitle = 0 Then
-                MessageBox.Show("No SubTitles selected, please select at least one!")
-                Exit Sub
-            End If
             ReDim filSubTitle(cntSubTitle)
             For i = 0 To cntSubTitle - 1
                 filSubTitle(i) = clbSubs.CheckedItems.Item(i).ToString
             Next
             cntMedia = clbMedia.CheckedItems.Count
-            If cntMedia = 0 Then
-                MessageBox.Show("No Media selected, please select at least one!")
-                Exit Sub
-            End If
             ReDim filMedia(cntMedia)
             For i = 0 To cntMedia - 1
                 filMedia(i) = clbMedia.CheckedItems.Item(i).ToString

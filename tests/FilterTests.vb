@@ -56,6 +56,14 @@ Public Class FilterTests
                           "No SubTitles selected, please select at least one!", "No Media selected, please select at least one!", _
                           "No SubTitles selected, please select at least one!"}, program.Messages)
             Assert.Equal(3, Harness.GridRows(Harness.Find(Of DataGrid)(program.Main, "dgTitles")).Count)
+            ' The refused Accepts saved nothing: the filter opens again as never set.
+            Dim reopened As String = Nothing
+            program.Expect(Of Form)(Sub(form)
+                                          reopened = Harness.Find(Of CheckBox)(form, "chkFilter").Checked & "|" & Harness.Find(Of CheckedListBox)(form, "clbGenre").CheckedItems.Count
+                                          Harness.Click(form, "btnCancel")
+                                      End Sub, "Filter")
+            Harness.Click(program.Main, "btnFilter")
+            Assert.Equal("True|0", reopened)
         End Using
     End Sub
 
