@@ -50,17 +50,19 @@ Public Class SearchForm
         Dim astrD(30) As String
 
         strSearch = txtSearch.Text
-        If strSearch = String.Empty Then
+        ' A text of spaces alone has no word to look for either.
+        If Trim(strSearch) = String.Empty Then
             Return
         End If
 
         strSearch = LTrim(strSearch)
         strSearch = RTrim(strSearch)
+        ' A text of n characters holds at most n words, so astrF has room for every word.
+        ReDim astrF(Len(strSearch))
 
-        ' Each space ends a word, so two spaces in a row give an empty word; astrF holds at most
-        ' 31 words.
+        ' A space ends a word; further spaces in a row are skipped, so no word is empty.
         For k = 1 To Len(strSearch)
-            If Mid(strSearch, k, 1) = " " Then
+            If Mid(strSearch, k, 1) = " " And ostr <> "" Then
                 astrF(i) = ostr
                 i += 1
                 ostr = ""
@@ -77,6 +79,7 @@ Public Class SearchForm
 
         For C = x To num - 1
             stitle = CStr(dvTitles.Item(C).Item("Title"))
+            ReDim astrD(Len(stitle))
             ostr = ""
 
             For k = 1 To Len(stitle)
@@ -117,7 +120,7 @@ Public Class SearchForm
             End If
 
             ss = 0
-            ' astrD is reused per title; only entries 0 to j are read.
+            ' astrD is made anew for each title; only entries 0 to j are read.
             j = 0
 
         Next

@@ -68,7 +68,8 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub SearchStepsThroughTheSoundAlikeTitlesAndSaysWhenThereIsNone()
-        Using program As New Harness(Harness.Films)
+        ' A title of more than 31 words among them.
+        Using program As New Harness(Harness.Films & "INSERT INTO Titles VALUES (4, '" & String.Join(" ", Enumerable.Repeat("la", 32)) & "', 'Drama', '*');")
             Dim grid As DataGrid = Harness.Find(Of DataGrid)(program.Main, "dgTitles")
             Dim shown As New List(Of Integer)
             Dim reachable As New List(Of Boolean)
