@@ -24,7 +24,10 @@ Public Class stringSound
         If lstr <> 0 Then
             ' The first character is kept as typed, only uppercased.
             S = Left(ostr, 1)
-            lastlet = 0
+            ' The first letter's own code counts as the last one, so a second letter of that code
+            ' is dropped, as Schindler and Shindler both give S5346.
+            li = Asc(S) - Asc("A") + 1
+            If li >= 1 And li <= 26 Then lastlet = ws(li - 1) + 48 Else lastlet = 0
             If lstr > 1 Then
                 For c = 2 To lstr
                     'Convert letters to corresponding digits

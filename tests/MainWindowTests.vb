@@ -115,7 +115,7 @@ Public Class MainWindowTests
     Public Sub WordsThatSoundAlikeGetTheSameCode()
         Dim first As New stringSound
         Dim second As New stringSound
-        For Each pair As String() In {New String() {"Robert", "rupert"}, New String() {"Night", "nigt"}, New String() {"Smith", "Smyth"}}
+        For Each pair As String() In {New String() {"Robert", "rupert"}, New String() {"Night", "nigt"}, New String() {"Smith", "Smyth"}, New String() {"Schindler", "shindler"}}
             first.search(pair(0))
             second.search(pair(1))
             Assert.Equal(first.S, second.S)
