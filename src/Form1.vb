@@ -1082,8 +1082,9 @@ Public Class Form1
         strPrint = strPrint & vbCrLf
 
         ' Each line is built from fixed-width fields: the ID right-aligned in 5, then " :", the
-        ' title cut and padded to 50, rating padded to 6 and genre to 11. For example, ID 42
-        ' starts as "   42 :".
+        ' title cut and padded to 50, rating padded to 6 and genre to 11. A longer rating, genre
+        ' or subtitle, such as a 12-letter genre, is written whole. For example, ID 42 starts as
+        ' "   42 :".
         For Pointer = 0 To (TotalMovieCount - 1)
             'ID title - 1
             strPrint = strPrint & Space(5 - Len(dvTitles.Item(Pointer).Item("IDTitle").ToString)) & dvTitles.Item(Pointer).Item("IDTitle") & " :"
@@ -1092,9 +1093,9 @@ Public Class Form1
             tmpStore = Strings.Left(CStr(dvTitles.Item(Pointer).Item("Title")), 50)
             strPrint = strPrint & tmpStore & Space(50 - Len(tmpStore)) & ":"
             'Rating - 3
-            strPrint = strPrint & dvTitles.Item(Pointer).Item("Rating") & Space(6 - Len(dvTitles.Item(Pointer).Item("Rating"))) & ":"
+            strPrint = strPrint & dvTitles.Item(Pointer).Item("Rating") & Space(Math.Max(0, 6 - Len(dvTitles.Item(Pointer).Item("Rating")))) & ":"
             'Genre - 4
-            strPrint = strPrint & dvTitles.Item(Pointer).Item("Genre") & Space(11 - Len(dvTitles.Item(Pointer).Item("Genre"))) & ":"
+            strPrint = strPrint & dvTitles.Item(Pointer).Item("Genre") & Space(Math.Max(0, 11 - Len(dvTitles.Item(Pointer).Item("Genre")))) & ":"
 
             'Media/s ready all fields
             mediaDownLine = "      :" & Space(4) & "''" & Space(44) & ":      :           :"
@@ -1109,7 +1110,7 @@ Public Class Form1
                 'Media
                 strPrint = strPrint & dvMedia.Item(count).Item("Media") & Space(5 - Len(dvMedia.Item(count).Item("Media"))) & ":"
                 'SubTitle
-                strPrint = strPrint & dvMedia.Item(count).Item("SubTitle") & Space(6 - Len(dvMedia.Item(count).Item("SubTitle"))) & ":"
+                strPrint = strPrint & dvMedia.Item(count).Item("SubTitle") & Space(Math.Max(0, 6 - Len(dvMedia.Item(count).Item("SubTitle")))) & ":"
                 'Item
                 strPrint = strPrint & dvMedia.Item(count).Item("Items") & vbCrLf
 

@@ -2,7 +2,8 @@ Public Class ExportImportTests
 
     <Fact>
     Public Sub MakeTxtWritesFixedWidthLinesWithEachFurtherMediaOnALineOfItsOwn()
-        Using program As New Harness(Harness.Films)
+        Using program As New Harness(Harness.Films & "INSERT INTO Titles VALUES (4, 'Iron Fist', 'Martial Arts', '*');" & _
+                                     "INSERT INTO Media VALUES (5, 4, 'VHS', '1', 'Eng');")
             Dim target As String = Path.Combine(program.Folder, "films.txt")
             program.ExpectFile(target)
             program.Menu("Options", "Make .txt")
@@ -12,7 +13,8 @@ Public Class ExportImportTests
             Assert.Equal("    1 :The Long Night" & Space(36) & ":***   :Drama      :DVD  :Eng   :1", lines(2))
             Assert.Equal("      :    ''" & Space(44) & ":      :           :VHS  :Dutch :2", lines(3))
             Assert.Equal("    2 :Sea Wolves" & Space(40) & ":**    :Action     :DivX :None  :1", lines(4))
-            Assert.Equal({"", "Total count movies : 3", "VideoBase 1.6"}, lines.Skip(6).Take(3))
+            Assert.Equal("    4 :Iron Fist" & Space(41) & ":*     :Martial Arts:VHS  :Eng   :1", lines(6))
+            Assert.Equal({"", "Total count movies : 4", "VideoBase 1.6"}, lines.Skip(7).Take(3))
         End Using
     End Sub
 
