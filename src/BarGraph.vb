@@ -34,6 +34,8 @@ Public Class BarGraph
         Dim myLGB As New LinearGradientBrush(Me.ClientRectangle, Color.BlueViolet, Color.LightBlue, LinearGradientMode.Horizontal)
         Dim gra As Graphics = Graphics.FromImage(GraphBM)
         gra.FillRectangle(myLGB, 0, 0, 750, 500)
+        gra.Dispose()
+        myLGB.Dispose()
         Me.BackgroundImage = GraphBM
 
         ' Matches the Media button, which starts checked.
@@ -105,6 +107,7 @@ Public Class BarGraph
 
         'Add finished bitmap to form
         picGraph1.Image = bmpCanvas
+        g.Dispose()
 
     End Sub
     'DrawBar --------------------------------------------------------------------------------------
@@ -158,6 +161,8 @@ Public Class BarGraph
         ' above the bar's top.
         If BarTop > 15 Then RightWall.AddLine(x + BarWidth, BarBottom - 15, x + TongueWidth, BarBottom)
         g.FillPath(Brushes.Firebrick, RightWall)
+        FrontWall.Dispose()
+        RightWall.Dispose()
 
         'Add category label, a bit above bottom of bar
         g.TranslateTransform(x + TextX, BarBottom - BarTop - 30) 'where I'd like it to be

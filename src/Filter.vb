@@ -26,6 +26,8 @@ Partial Class Filter
         Dim oLGB As New Drawing2D.LinearGradientBrush(Me.ClientRectangle, Color.BlueViolet, Color.LightBlue, Drawing2D.LinearGradientMode.Horizontal)
         Dim g As Graphics = Graphics.FromImage(X)
         g.FillRectangle(oLGB, 0, 0, 800, 500)
+        g.Dispose()
+        oLGB.Dispose()
         Me.BackgroundImage = X
         ' All three adapters fill the same dataset, each into its own mapped table: GenreType,
         ' RatingType and SubTitleType.

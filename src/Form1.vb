@@ -49,6 +49,8 @@ Public Class Form1
         Dim LBrush As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, Color.BlueViolet, Color.LightBlue, LinearGradientMode.Horizontal)
         Dim g As Graphics = Graphics.FromImage(bmap)
         g.FillRectangle(LBrush, 0, 0, 700, 500)
+        g.Dispose()
+        LBrush.Dispose()
         Me.BackgroundImage = bmap
 
         DsVideo.Clear()
@@ -1334,6 +1336,9 @@ Public Class Form1
         g.DrawString("select", f2, LBrush, 52, 20)
         g.DrawString("sort->", f2, LBrush, 2, 63)
         g.DrawString("movie count:", f2, LBrush, 344, 7)
+        LBrush.Dispose()
+        f.Dispose()
+        f2.Dispose()
     End Sub
 
     Private Sub MenuContact_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuContact.Click

@@ -14,6 +14,8 @@ Public Class InfoForm
         Dim lBlue As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, Color.BlueViolet, Color.LightBlue, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
         Dim g As Graphics = Graphics.FromImage(bmp)
         g.FillRectangle(lBlue, 0, 0, 700, 500)
+        g.Dispose()
+        lBlue.Dispose()
         Me.BackgroundImage = bmp
 
         txtTitle.Text = curTitle.ToString

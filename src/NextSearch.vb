@@ -24,6 +24,8 @@ Public Class NextSearch
         Dim lgb As New LinearGradientBrush(Me.ClientRectangle, Color.BlueViolet, Color.LightBlue, LinearGradientMode.Horizontal)
         Dim g As Graphics = Graphics.FromImage(bm)
         g.FillRectangle(lgb, 0, 0, 700, 500)
+        g.Dispose()
+        lgb.Dispose()
         Me.BackgroundImage = bm
         Me.lblstrSearch.Text = Module1.strSearch
         ' StartPosition is Manual, so this saved position is used instead of the designer's 20,20.

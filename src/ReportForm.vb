@@ -34,6 +34,8 @@ Public Class ReportForm
 
         objGraph = Graphics.FromImage(objBit)
         objGraph.FillRectangle(objBrush, 0, 0, 750, 500)
+        objGraph.Dispose()
+        objBrush.Dispose()
         Me.BackgroundImage = objBit
 
         daGenre.Fill(DsReport1.GenreType)
@@ -359,6 +361,7 @@ Public Class ReportForm
         Dim Graph As New BarGraph
 
         Graph.ShowDialog()
+        Graph.Dispose()
     End Sub
 
 End Class

@@ -27,6 +27,8 @@ Public Class SearchForm
         Dim br As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, Color.BlueViolet, Color.LightBlue, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
         Dim gBm As Graphics = Graphics.FromImage(bmp)
         gBm.FillRectangle(br, 0, 0, 700, 500)
+        gBm.Dispose()
+        br.Dispose()
         Me.BackgroundImage = bmp
 
         ' One slot per title is enough, since each title is stored at most once per search.

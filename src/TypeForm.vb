@@ -30,6 +30,8 @@ Public Class TypeForm
         g = Graphics.FromImage(BackgroundPic)
 
         g.FillRectangle(bgGrad, 0, 0, 700, 500)
+        g.Dispose()
+        bgGrad.Dispose()
         Me.BackgroundImage = BackgroundPic
 
         ' Any table name other than "GenreType" or "RatingType" is loaded through the subtitle

@@ -58,6 +58,8 @@ Public Class newFilm
         Dim g As Graphics = Graphics.FromImage(img)
         ' Fill the bitmap with a gradient
         g.FillRectangle(br, 0, 0, 700, 500)
+        g.Dispose()
+        br.Dispose()
         ' Paint the gradient onto the form
         Me.BackgroundImage = img
 
