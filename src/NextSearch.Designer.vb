@@ -58,7 +58,7 @@ Partial Class NextSearch
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.LightGray
-        Me.ClientSize = New System.Drawing.Size(182, 60)
+        Me.ClientSize = New System.Drawing.Size(182, 80)
         Me.ControlBox = False
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblstrSearch, Me.btnSStop, Me.btnSNext})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D

@@ -32,7 +32,7 @@ Public Class NextSearch
         Me.Location = New Point(Module1.setX, Module1.SetY)
         ' Mono takes the caption off the designed client height of a form without a ControlBox, which
         ' hides Next and Stop, so the designer's height is set again.
-        Me.ClientSize = New Size(Me.ClientSize.Width, 60)
+        Me.ClientSize = New Size(Me.ClientSize.Width, 80)
     End Sub
 
     Private Sub btnSNext_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSNext.MouseHover
