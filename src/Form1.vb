@@ -1168,25 +1168,21 @@ Public Class Form1
             StringHtm = StringHtm & "    <td width=""43%"">" & Strings.Left(CStr(dvTitles.Item(Pointer).Item("Title")), 50) & "</td>" & vbCrLf
             'Rating - 3
             StringHtm = StringHtm & "    <td width=""11%"">" & dvTitles.Item(Pointer).Item("Rating") & "</td>" & vbCrLf
-            StringHtm = StringHtm & "    </td>" & vbCrLf
             'Genre - 4
             StringHtm = StringHtm & "    <td width=""7%"">" & dvTitles.Item(Pointer).Item("Genre") & "</td>" & vbCrLf
-            StringHtm = StringHtm & "    </td>" & vbCrLf
 
             'Media/s ready all fields
             dvMedia.RowFilter = "IDTitle = '" & dvTitles.Item(Pointer).Item("IDTitle") & "'" & vbCrLf
             For count = 0 To dvMedia.Count - 1
                 'Print media separated by title if > 1 
                 If count > 0 Then
+                    StringHtm = StringHtm & "  <tr>" & vbCrLf
                     StringHtm = StringHtm & "    <td width=""6%"">" & vbCrLf
                     StringHtm = StringHtm & "      <div align=""right"">'</div>" & vbCrLf
                     StringHtm = StringHtm & "    </td>" & vbCrLf
                     StringHtm = StringHtm & "    <td width=""43%"">'" & vbCrLf & "</td>" & vbCrLf
-                    StringHtm = StringHtm & "    </td>" & vbCrLf
                     StringHtm = StringHtm & "    <td width=""11%"">'</td>" & vbCrLf
-                    StringHtm = StringHtm & "    </td>" & vbCrLf
                     StringHtm = StringHtm & "    <td width=""7%"">'</td>" & vbCrLf
-                    StringHtm = StringHtm & "    </td>" & vbCrLf
                 End If
                 'Media
                 StringHtm = StringHtm & "    <td width=""8%"">" & dvMedia.Item(count).Item("Media") & "</td>" & vbCrLf
@@ -1196,6 +1192,8 @@ Public Class Form1
                 StringHtm = StringHtm & "    <td width=""12%"">" & dvMedia.Item(count).Item("Items") & "</td>" & vbCrLf
                 StringHtm = StringHtm & " </tr>" & vbCrLf
             Next
+            ' A title without media ends its row here.
+            If dvMedia.Count = 0 Then StringHtm = StringHtm & " </tr>" & vbCrLf
         Next
         StringHtm = StringHtm & "</table>" & vbCrLf
         StringHtm = StringHtm & "<p>Total film count : " & dvTitles.Count.ToString & "</p>" & vbCrLf
