@@ -48,8 +48,8 @@ Public Class SearchForm
         Dim ostr As String
         Dim ss As Integer
 
-        Dim astrF(30) As String
-        Dim astrD(30) As String
+        Dim astrF() As String
+        Dim astrD() As String
 
         strSearch = txtSearch.Text
         ' A text of spaces alone has no word to look for either.
