@@ -119,7 +119,6 @@ Public Class BarGraph
         Dim TongueWidth As Single
         Dim ShadowWidth As Single
         Dim TextX As Single
-        Dim TextY As Single
         Dim TextAngle As Single
         Dim FrontWall As Drawing2D.GraphicsPath
         Dim RightWall As Drawing2D.GraphicsPath

@@ -17,7 +17,6 @@ Partial Class Filter
         Dim i As Integer
         Dim s As Integer
         Dim r As Integer
-        Dim q As Integer
         Dim Y As New Boolean
         Y = True
         ' The bitmap is larger than the 770 by 390 client area, so the gradient covers the whole
@@ -102,10 +101,6 @@ Partial Class Filter
     ''' </summary>
     Private Sub btnAccept_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAccept.Click
         Dim i As Integer
-        Dim X As Integer
-        Dim Y As Integer
-        Dim Z As Integer
-        Dim K As Integer
         If chkFilter.Checked = False Then
             ' Every group is checked before any saved filter state changes, so a refused Accept
             ' followed by Cancel leaves the filter as it was.

@@ -10,8 +10,6 @@ Imports System.ComponentModel
 ''' </summary>
 Public Class SearchForm
 
-    Private Ws(27) As Integer
-
     Public Sub New()
         MyBase.New()
 

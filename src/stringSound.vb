@@ -13,7 +13,7 @@ Public Class stringSound
 
     'Search string
     Public Sub search(ByVal istr As String)
-        Dim ostr, thestr As String
+        Dim ostr As String
         Dim li, c, lstr, lastlet, thelet As Integer
         'Uppercase original string
         ostr = istr.ToUpper
