@@ -17,8 +17,6 @@ Partial Class Filter
         Dim i As Integer
         Dim s As Integer
         Dim r As Integer
-        Dim Y As New Boolean
-        Y = True
         ' The bitmap is larger than the 770 by 390 client area, so the gradient covers the whole
         ' form.
         Dim X As New Bitmap(800, 500)
@@ -35,7 +33,7 @@ Partial Class Filter
         Me.daSubTitle.Fill(Me.DsTypes1)
         ' Filterset True means a filter is active, so "No Filter" starts unchecked. Otherwise it
         ' starts checked and shown in red.
-        If Filterset = Y Then
+        If Filterset = True Then
             chkFilter.Checked = False
             chkFilter.ForeColor = Color.Black
         Else

@@ -447,8 +447,8 @@ Public Class Form1
                 ' Deleting moves the grid and the binding position one row ahead, so both are set
                 ' back one. This is done only while rows remain.
                 If dgTitles.CurrentRowIndex < dvTitles.Count Then
-                    CType(Me.dgTitles, DataGrid).CurrentRowIndex -= 1
-                    CType(Me.BindingContext(dvTitles), BindingManagerBase).Position -= 1
+                    dgTitles.CurrentRowIndex -= 1
+                    Me.BindingContext(dvTitles).Position -= 1
                 Else
                     ' Mono's grid keeps a deleted last row as its current row, and fails when it
                     ' leaves it, while the binding has already moved to the row above. Bound
@@ -637,7 +637,7 @@ Public Class Form1
                     DsVideo.Media.Rows.Add(myMedia)
                 Next
             Catch
-                MessageBox.Show("Problem loading .dat file!" & vbCrLf & Err.Description.ToString, "Loading .dat file error.")
+                MessageBox.Show("Problem loading .dat file!" & vbCrLf & Err.Description, "Loading .dat file error.")
             Finally
                 FileClose(1)
                 Modified = True

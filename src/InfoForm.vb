@@ -18,7 +18,7 @@ Public Class InfoForm
         lBlue.Dispose()
         Me.BackgroundImage = bmp
 
-        txtTitle.Text = curTitle.ToString
+        txtTitle.Text = curTitle
         ' Fill loads the whole Info table, and the row for this title is picked out on the client
         ' side.
         Me.daInfo.Fill(DsInfo1)
@@ -84,7 +84,7 @@ Public Class InfoForm
         If txtImdb.Text.Length <> 7 Then
             strQuestion = ""
         Else
-            strQuestion = "Title?" & txtImdb.Text.ToString
+            strQuestion = "Title?" & txtImdb.Text
         End If
 
         strUrl = strUrl & strQuestion

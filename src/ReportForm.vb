@@ -59,7 +59,7 @@ Public Class ReportForm
         ' not filtered.
         dvTitles2.Table = dvTitles.Table.Copy
         ' The total is read before any RowFilter is set on dvTitles2, so it counts every title.
-        TitlesCount = CInt(dvTitles2.Count.ToString)
+        TitlesCount = dvTitles2.Count
         lblCount.Text = TitlesCount.ToString
 
         'Set Datatable headers

@@ -39,7 +39,7 @@ Public Class SearchForm
     End Sub
 
     Private Sub btnSearchF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchF.Click
-        Dim i, j, k, x As Integer
+        Dim i, j, k As Integer
         Dim str1, str2 As stringSound
         Dim stitle As String
         Dim num As Integer
@@ -74,10 +74,9 @@ Public Class SearchForm
 
         astrF(i) = ostr
 
-        x = 0
         num = dvTitles.Count
 
-        For C = x To num - 1
+        For C = 0 To num - 1
             stitle = CStr(dvTitles.Item(C).Item("Title"))
             ReDim astrD(Len(stitle))
             ostr = ""
@@ -114,7 +113,7 @@ Public Class SearchForm
 
             ' A title matches only when all i + 1 query words were found.
             If ss = i + 1 Then
-                matches(Module1.mc) = CInt(C)
+                matches(Module1.mc) = C
                 Module1.mc += 1
                 ss = 0
             End If
