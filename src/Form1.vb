@@ -237,13 +237,12 @@ Public Class Form1
             If Filterset = True Then tekst = tekst & " exl. filter"
             tekst = tekst & " to VideoBase?"
             myUpdate = MessageBox.Show(tekst, "Update", MessageBoxButtons.OKCancel)
-            ' A return of 1 is OK and 2 is Cancel.
-            If myUpdate = 1 Then
+            If myUpdate = DialogResult.OK Then
                 ' Rows deleted in the grid are still pending in the dataset, so updating with an
                 ' empty grid removes every film from the database.
                 If dvTitles.Count = 0 Then
                     myUpdate = MessageBox.Show("Because the grid is empty, this will delete all films in database!!", "Updating empty grid", MessageBoxButtons.OKCancel)
-                    If myUpdate = 2 Then Exit Sub
+                    If myUpdate = DialogResult.Cancel Then Exit Sub
                 End If
 
                 currDir = Directory.GetCurrentDirectory()
@@ -870,7 +869,7 @@ Public Class Form1
         If dvTitles.Count > 0 Then
             Dim myCancel As Integer
             myCancel = MessageBox.Show("Current data loaded wil be lost! (not in DataBase)", "Read Xml file", MessageBoxButtons.OKCancel)
-            If myCancel = 2 Then Exit Sub
+            If myCancel = DialogResult.Cancel Then Exit Sub
         End If
 
         ' Modified is set before reading, so a later Update writes whatever the dataset holds
