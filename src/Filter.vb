@@ -19,13 +19,13 @@ Partial Class Filter
         Dim r As Integer
         ' The bitmap is larger than the 770 by 390 client area, so the gradient covers the whole
         ' form.
-        Dim X As New Bitmap(800, 500)
+        Dim bmp As New Bitmap(800, 500)
         Dim oLGB As New Drawing2D.LinearGradientBrush(Me.ClientRectangle, Color.BlueViolet, Color.LightBlue, Drawing2D.LinearGradientMode.Horizontal)
-        Dim g As Graphics = Graphics.FromImage(X)
+        Dim g As Graphics = Graphics.FromImage(bmp)
         g.FillRectangle(oLGB, 0, 0, 800, 500)
         g.Dispose()
         oLGB.Dispose()
-        Me.BackgroundImage = X
+        Me.BackgroundImage = bmp
         ' All three adapters fill the same dataset, each into its own mapped table: GenreType,
         ' RatingType and SubTitleType.
         Me.daGenre.Fill(Me.DsTypes1)

@@ -667,7 +667,7 @@ Public Class Form1
             Exit Sub
         End If
 
-        Dim curTitle, curMedia As Integer
+        Dim curRow, curMedia As Integer
         Dim n As Integer
         Dim IDTitle As Object
         Dim Titles As DataRowView
@@ -720,17 +720,17 @@ Public Class Form1
 
         ' The row index is clamped into 0..Count-1 before it is used. It comes from the grid, not
         ' from the binding context.
-        curTitle = dgTitles.CurrentRowIndex
-        If curTitle > dvTitles.Count - 1 Then curTitle = dvTitles.Count - 1
-        If curTitle < 0 Then curTitle = 0
+        curRow = dgTitles.CurrentRowIndex
+        If curRow > dvTitles.Count - 1 Then curRow = dvTitles.Count - 1
+        If curRow < 0 Then curRow = 0
 
-        IDTitle = dvTitles(curTitle)(0)
+        IDTitle = dvTitles(curRow)(0)
 
         ' The title fields and the media rows below are written from nTitle, nGenre, nRating and
         ' newMedia.
-        dvTitles(curTitle)(1) = nTitle
-        dvTitles(curTitle)(2) = nGenre
-        dvTitles(curTitle)(3) = nRating
+        dvTitles(curRow)(1) = nTitle
+        dvTitles(curRow)(2) = nGenre
+        dvTitles(curRow)(3) = nRating
 
         For n = 0 To 6
             If newMedia(n, 0) <> "" Then

@@ -42,7 +42,7 @@ Module Module1
     Public mc As Integer
     Public matches() As Integer
     Public strSearch As String
-    Public setX As Integer
+    Public SetX As Integer
     Public SetY As Integer
     Public BAR(4, 256) As Integer
     Public ValueBar(4, 256) As String 'This is the start value of the bar

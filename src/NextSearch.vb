@@ -13,7 +13,7 @@ Public Class NextSearch
     Private Sub btnSNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSNext.Click
         ' Only Next saves the position, so the next dialog reopens where the user left this one.
         ' Stop keeps the old position.
-        Module1.setX = Me.Location.X
+        Module1.SetX = Me.Location.X
         Module1.SetY = Me.Location.Y
         Me.DialogResult = Windows.Forms.DialogResult.Yes
     End Sub
@@ -29,7 +29,7 @@ Public Class NextSearch
         Me.BackgroundImage = bm
         Me.lblstrSearch.Text = Module1.strSearch
         ' StartPosition is Manual, so this saved position is used instead of the designer's 20,20.
-        Me.Location = New Point(Module1.setX, Module1.SetY)
+        Me.Location = New Point(Module1.SetX, Module1.SetY)
         ' Mono takes the caption off the designed client height of a form without a ControlBox, which
         ' hides Next and Stop, so the designer's height is set again.
         Me.ClientSize = New Size(Me.ClientSize.Width, 80)

@@ -51,7 +51,7 @@ Public Class ReportForm
 
         Dim y As Integer
         Dim rowMedia, rowSubTitle, rowGenre, rowRating As DataRow
-        Dim n As String() = New String() {"Cam", "DivX", "DVD", "SVCD", "VCD", "VHS", "DVD R"}
+        Dim mediaNames As String() = New String() {"Cam", "DivX", "DVD", "SVCD", "VCD", "VHS", "DVD R"}
 
         'set dataviews
         dvGenre.Table = DsReport1.GenreType
@@ -76,11 +76,11 @@ Public Class ReportForm
         ' stay equal to the list length.
         For y = 0 To 6
             rowMedia = dtMedia.NewRow()
-            rowMedia.Item("Media") = n(y)
-            dvMedia.RowFilter = "Media =  " & "'" & n(y) & "'"
+            rowMedia.Item("Media") = mediaNames(y)
+            dvMedia.RowFilter = "Media =  " & "'" & mediaNames(y) & "'"
             rowMedia.Item("Items") = dvMedia.Count
             BAR(4, y) = dvMedia.Count
-            ValueBar(4, y) = n(y)
+            ValueBar(4, y) = mediaNames(y)
             CC(4) = 7
             dtMedia.Rows.Add(rowMedia)
         Next y

@@ -20,7 +20,7 @@ Public Class SearchForm
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SearchForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim bmp As New Bitmap(700, 500)
         Dim br As New System.Drawing.Drawing2D.LinearGradientBrush(Me.ClientRectangle, Color.BlueViolet, Color.LightBlue, System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
         Dim gBm As Graphics = Graphics.FromImage(bmp)

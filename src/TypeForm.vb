@@ -23,7 +23,7 @@ Public Class TypeForm
         ' This is reached only if Update does not throw, so a failed save leaves the dialog open.
         DialogResult = DialogResult.OK
     End Sub
-    Private Sub TypeForm_Load(ByVal sender As Object, ByVal eBoxActor As System.EventArgs) Handles MyBase.Load
+    Private Sub TypeForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim BackgroundPic As New Bitmap(700, 500)
         Dim bgGrad As New Drawing2D.LinearGradientBrush(Me.ClientRectangle, Color.BlueViolet, Color.LightBlue, Drawing2D.LinearGradientMode.Horizontal)
         Dim g As Graphics
@@ -47,18 +47,18 @@ Public Class TypeForm
         dgType.DataMember = strTable
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        Dim BindParameters As BindingManagerBase
+        Dim BindManager As BindingManagerBase
         ' This uses the same dataset and member as the grid, so Current is the grid's selected
         ' row.
-        BindParameters = Me.BindingContext.Item(Me.DsCustomType1, strTable)
+        BindManager = Me.BindingContext.Item(Me.DsCustomType1, strTable)
         ' Position is below zero when the table has no rows.
-        If BindParameters.Position < 0 Then
+        If BindManager.Position < 0 Then
             MessageBox.Show("No more type's to delete.")
             Exit Sub
         End If
         Dim drvMyView As DataRowView
         Dim drMyRow As DataRow
-        drvMyView = BindParameters.Current
+        drvMyView = BindManager.Current
         drMyRow = drvMyView.Row
         ' Delete only marks the row in the dataset. The database row is removed when Ready calls
         ' Update, and Cancel never saves the dataset.

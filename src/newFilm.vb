@@ -67,8 +67,8 @@ Public Class newFilm
         ' The connection string names VideoDat.mdb without a path, so the fills must run with the
         ' application folder as current directory. The previous directory is restored right after.
         System.IO.Directory.SetCurrentDirectory(appDir)
-        Dim dummy As Integer
-        Dim dummy3, dummy4 As Integer
+        Dim i As Integer
+        Dim mi, ms As Integer
         daGenreType.Fill(DsType1.GenreType)
         daRatingType.Fill(DsType1.RatingType)
         daSubtitleType.Fill(DsType1.SubTitleType)
@@ -78,36 +78,36 @@ Public Class newFilm
         System.IO.Directory.SetCurrentDirectory(currDir)
 
         ' Each lookup query selects one column, so Item(0) is the display value.
-        For dummy = 0 To DsType1.RatingType.Count - 1
-            cmbRating.Items.Add(DsType1.RatingType.Rows(dummy).Item(0))
+        For i = 0 To DsType1.RatingType.Count - 1
+            cmbRating.Items.Add(DsType1.RatingType.Rows(i).Item(0))
         Next
 
-        For dummy = 0 To DsType1.GenreType.Count - 1
-            cmbGenre.Items.Add(DsType1.GenreType.Rows(dummy).Item(0))
+        For i = 0 To DsType1.GenreType.Count - 1
+            cmbGenre.Items.Add(DsType1.GenreType.Rows(i).Item(0))
         Next
 
         ' All seven formats share one subtitle list and one item list, loaded into every combo.
         With DsType1.SubTitleType
-            For dummy = 0 To .Count - 1
-                cmbSubCam.Items.Add(.Rows(dummy).Item(0))
-                cmbSubDivX.Items.Add(.Rows(dummy).Item(0))
-                cmbSubDVD.Items.Add(.Rows(dummy).Item(0))
-                cmbSubSVCD.Items.Add(.Rows(dummy).Item(0))
-                cmbSubVCD.Items.Add(.Rows(dummy).Item(0))
-                cmbSubVHS.Items.Add(.Rows(dummy).Item(0))
-                cmbSubDVDR.Items.Add(.Rows(dummy).Item(0))
+            For i = 0 To .Count - 1
+                cmbSubCam.Items.Add(.Rows(i).Item(0))
+                cmbSubDivX.Items.Add(.Rows(i).Item(0))
+                cmbSubDVD.Items.Add(.Rows(i).Item(0))
+                cmbSubSVCD.Items.Add(.Rows(i).Item(0))
+                cmbSubVCD.Items.Add(.Rows(i).Item(0))
+                cmbSubVHS.Items.Add(.Rows(i).Item(0))
+                cmbSubDVDR.Items.Add(.Rows(i).Item(0))
             Next
         End With
 
         With DsType1.ItemType
-            For dummy = 0 To .Count - 1
-                cmbItemCam.Items.Add(.Rows(dummy).Item(0))
-                cmbItemDivX.Items.Add(.Rows(dummy).Item(0))
-                cmbItemDVD.Items.Add(.Rows(dummy).Item(0))
-                cmbItemSVCD.Items.Add(.Rows(dummy).Item(0))
-                cmbItemVCD.Items.Add(.Rows(dummy).Item(0))
-                cmbItemVHS.Items.Add(.Rows(dummy).Item(0))
-                cmbItemDVDR.Items.Add(.Rows(dummy).Item(0))
+            For i = 0 To .Count - 1
+                cmbItemCam.Items.Add(.Rows(i).Item(0))
+                cmbItemDivX.Items.Add(.Rows(i).Item(0))
+                cmbItemDVD.Items.Add(.Rows(i).Item(0))
+                cmbItemSVCD.Items.Add(.Rows(i).Item(0))
+                cmbItemVCD.Items.Add(.Rows(i).Item(0))
+                cmbItemVHS.Items.Add(.Rows(i).Item(0))
+                cmbItemDVDR.Items.Add(.Rows(i).Item(0))
             Next
         End With
 
@@ -120,55 +120,55 @@ Public Class newFilm
             cmbGenre.Text = nGenre
             ' Rows are matched by format name, not position, so the first MediaCount rows may come
             ' in any order. Each matched row is blanked once copied to the form.
-            For dummy = 0 To MediaCount - 1
-                If newMedia(dummy, 0) = "Cam" Then
+            For i = 0 To MediaCount - 1
+                If newMedia(i, 0) = "Cam" Then
                     chkCam.Checked = True
-                    cmbSubCam.Text = newMedia(dummy, 1)
-                    cmbItemCam.Text = newMedia(dummy, 2)
-                    emptyMedia(dummy)
+                    cmbSubCam.Text = newMedia(i, 1)
+                    cmbItemCam.Text = newMedia(i, 2)
+                    emptyMedia(i)
                 End If
-                If newMedia(dummy, 0) = "DivX" Then
+                If newMedia(i, 0) = "DivX" Then
                     chkDivX.Checked = True
-                    cmbSubDivX.Text = newMedia(dummy, 1)
-                    cmbItemDivX.Text = newMedia(dummy, 2)
-                    emptyMedia(dummy)
+                    cmbSubDivX.Text = newMedia(i, 1)
+                    cmbItemDivX.Text = newMedia(i, 2)
+                    emptyMedia(i)
                 End If
-                If newMedia(dummy, 0) = "DVD" Then
+                If newMedia(i, 0) = "DVD" Then
                     chkDVD.Checked = True
-                    cmbSubDVD.Text = newMedia(dummy, 1)
-                    cmbItemDVD.Text = newMedia(dummy, 2)
-                    emptyMedia(dummy)
+                    cmbSubDVD.Text = newMedia(i, 1)
+                    cmbItemDVD.Text = newMedia(i, 2)
+                    emptyMedia(i)
                 End If
-                If newMedia(dummy, 0) = "SVCD" Then
+                If newMedia(i, 0) = "SVCD" Then
                     chkSVCD.Checked = True
-                    cmbSubSVCD.Text = newMedia(dummy, 1)
-                    cmbItemSVCD.Text = newMedia(dummy, 2)
-                    emptyMedia(dummy)
+                    cmbSubSVCD.Text = newMedia(i, 1)
+                    cmbItemSVCD.Text = newMedia(i, 2)
+                    emptyMedia(i)
                 End If
-                If newMedia(dummy, 0) = "VCD" Then
+                If newMedia(i, 0) = "VCD" Then
                     chkVCD.Checked = True
-                    cmbSubVCD.Text = newMedia(dummy, 1)
-                    cmbItemVCD.Text = newMedia(dummy, 2)
-                    emptyMedia(dummy)
+                    cmbSubVCD.Text = newMedia(i, 1)
+                    cmbItemVCD.Text = newMedia(i, 2)
+                    emptyMedia(i)
                 End If
-                If newMedia(dummy, 0) = "VHS" Then
+                If newMedia(i, 0) = "VHS" Then
                     chkVHS.Checked = True
-                    cmbSubVHS.Text = newMedia(dummy, 1)
-                    cmbItemVHS.Text = newMedia(dummy, 2)
-                    emptyMedia(dummy)
+                    cmbSubVHS.Text = newMedia(i, 1)
+                    cmbItemVHS.Text = newMedia(i, 2)
+                    emptyMedia(i)
                 End If
-                If newMedia(dummy, 0) = "DVD R" Then
+                If newMedia(i, 0) = "DVD R" Then
                     chkDVDR.Checked = True
-                    cmbSubDVDR.Text = newMedia(dummy, 1)
-                    cmbItemDVDR.Text = newMedia(dummy, 2)
-                    emptyMedia(dummy)
+                    cmbSubDVDR.Text = newMedia(i, 1)
+                    cmbItemDVDR.Text = newMedia(i, 2)
+                    emptyMedia(i)
                 End If
             Next
             ' The whole 7 by 3 array is blanked here, so it must have at least that size. After
             ' this, newMedia holds only what check writes on save.
-            For dummy3 = 0 To 6
-                For dummy4 = 0 To 2
-                    newMedia(dummy3, dummy4) = ""
+            For mi = 0 To 6
+                For ms = 0 To 2
+                    newMedia(mi, ms) = ""
                 Next
             Next
         Else
